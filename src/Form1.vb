@@ -18,7 +18,6 @@ Public Class Form1
 
     'フォームが閉じられてるときのイベント
     Private Sub Form1_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        Me.Dispose()
     End Sub
 
     'フォームが閉じる前の処理
@@ -121,6 +120,8 @@ Public Class Form1
             'アクセス権を設定する
             di.SetAccessControl(ds)
 
+        Catch ex As PlatformNotSupportedException
+            ' アクセス権は Windows だけのもの。ほかの環境ではそのまま進む
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -132,10 +133,8 @@ Public Class Form1
     Sub DirLoad()
         ComboBox1.Items.Clear()
         For Each FilePath As String In IO.Directory.GetDirectories(Fo.Rdir)
-            ' Keeps the text after the last backslash. For "C:\d\abc", InStrRev gives 5 and Mid
-            ' starts at 6, giving "abc". With no backslash, InStrRev gives 0 and the whole string
-            ' is kept.
-            Dim Title As String = Mid(FilePath, InStrRev(FilePath, "\") + 1)
+            ' Keeps the folder's own name, whichever separator the path uses.
+            Dim Title As String = IO.Path.GetFileName(FilePath)
             ComboBox1.Items.Add(Title)
 
         Next
@@ -152,7 +151,7 @@ Public Class Form1
         Try
             ' A missing or unreadable folder leaves the list empty without any message.
             For Each FilePath As String In IO.Directory.GetFiles(NowDir)
-                Dim Title As String = Mid(FilePath, InStrRev(FilePath, "\") + 1)
+                Dim Title As String = IO.Path.GetFileName(FilePath)
                 ListBox1.Items.Add(Title)
             Next
         Catch
@@ -408,10 +407,10 @@ Public Class Form1
             'すまないが、ページファイルはDirLoad,FileListLoad関数を応用できなかった
             'その場にしたくなかったがかなりやぶったやり方で作成したごめんなさい
             For Each Dir As String In IO.Directory.GetDirectories(Fo.Rdir)
-                Dim DirName As String = Mid(Dir, InStrRev(Dir, "\") + 1)
+                Dim DirName As String = IO.Path.GetFileName(Dir)
                 IO.Directory.CreateDirectory(FBD.SelectedPath & "\日記帳バックアップ" & "\" & DirName)
                 For Each FilePath As String In IO.Directory.GetFiles(Dir)
-                    Dim FileName As String = Mid(FilePath, InStrRev(FilePath, "\") + 1)
+                    Dim FileName As String = IO.Path.GetFileName(FilePath)
                     ' File.Copy without the overwrite flag throws when the target already exists,
                     ' so backing up twice into the same folder stops at the first existing file.
                     ' Only the folders directly under Rdir and the files directly inside them are
