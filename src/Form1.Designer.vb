@@ -362,6 +362,7 @@ Partial Class Form1
         Me.ComboBox1.Location = New System.Drawing.Point(0, 51)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(158, 20)
+        Me.ComboBox1.Sorted = True
         Me.ComboBox1.TabIndex = 3
         '
         'ListBox1
@@ -373,6 +374,7 @@ Partial Class Form1
         Me.ListBox1.Location = New System.Drawing.Point(0, 67)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(158, 244)
+        Me.ListBox1.Sorted = True
         Me.ListBox1.TabIndex = 4
         '
         'RichTextBox1

@@ -179,6 +179,13 @@ Public Class Form1
     Sub LoadFile(ByVal NowName As String)
         Try
             RichTextBox1.LoadFile(NowName, RichTextBoxStreamType.RichText)
+            ' Mono reads the file's closing \par as one more empty line, which would grow at
+            ' every save and load. It is taken off again and the caret goes back to the start.
+            If RichTextBox1.Text.EndsWith(vbLf) Then
+                RichTextBox1.Select(RichTextBox1.TextLength - 1, 1)
+                RichTextBox1.SelectedText = ""
+                RichTextBox1.Select(0, 0)
+            End If
         Catch ex As Exception
             ' When the load fails, the editor's current content is written to that path instead.
             ' From the list handler the editor was just cleared, so this leaves an empty entry

@@ -9,7 +9,7 @@ Public Class Form2
 
         ' The open page is saved under its old name first, because NowName is replaced at the end
         ' with the new page's path.
-        Form1.RichTextBox1.SaveFile(Form1.Fo.NowName)
+        Form1.RichTextBox1.SaveFile(Form1.Fo.NowName, RichTextBoxStreamType.RichText)
         Form1.TSL1.Text = Form1.Fo.NowName & "を保存しました"
 
         Form1.Fo.Year = TB_Year.Text
