@@ -338,9 +338,10 @@ Public Class Form1
 
     '貼り付けメッソド
     Sub Paste()
-        ' Paste is skipped unless the clipboard holds text.
+        ' Paste is skipped unless the clipboard holds text. The text is pasted as plain text:
+        ' Mono's rich-text paste leaves the caret one character short at the end of a line.
         If Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
-            RichTextBox1.Paste()
+            RichTextBox1.Paste(DataFormats.GetFormat(DataFormats.Text))
         End If
     End Sub
 

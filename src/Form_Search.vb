@@ -23,7 +23,7 @@ Public Class Form_Search
         Pointer = Form1.RichTextBox1.Text.IndexOf(FindStr, CPoint)
 
         If Pointer > -1 Then
-            Length = Len(FindStr)
+            Length = Len(CStr(FindStr))
             Form1.RichTextBox1.Select(Pointer, Length)
             Form1.RichTextBox1.ScrollToCaret()
             Form1.FindChar = FindStr
@@ -48,14 +48,14 @@ Public Class Form_Search
             FindStr = CType(TextBox1.Text, Char)
         End If
 
-        ' Len of a Char is 1: with the caret at 10, searching resumes at 11, past the current
-        ' match.
-        Length = Len(FindStr)
+        ' Len of a Char is 2 (its size in bytes), so it is taken as a String, whose length is 1:
+        ' with the caret at 10, searching resumes at 11, past the current match.
+        Length = Len(CStr(FindStr))
         CPoint = CPoint + Length
         Pointer = Form1.RichTextBox1.Text.IndexOf(FindStr, CPoint)
 
         If Pointer > -1 Then
-            Length = Len(FindStr)
+            Length = Len(CStr(FindStr))
             Form1.RichTextBox1.Select(Pointer, Length)
             Form1.RichTextBox1.ScrollToCaret()
             Me.Dispose()
