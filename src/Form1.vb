@@ -15,6 +15,9 @@ Public Class Form1
     Public NowDayindex As Integer 'リストボックスの選択しているインデックス
     Public Fstream As FileStream '日記ファイル
     Public FindChar As String
+    Public Undos As New Stack(Of String) '元に戻すための、それぞれの変更の前のページ(Rtf)
+    Public PageRtf As String '最後の変更の後のページ(Rtf)
+    Public Undoing As Boolean '元に戻している間は、その変更を取っておかない
 
     'フォームが閉じられてるときのイベント
     Private Sub Form1_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
@@ -179,19 +182,24 @@ Public Class Form1
     Sub LoadFile(ByVal NowName As String)
         Try
             RichTextBox1.LoadFile(NowName, RichTextBoxStreamType.RichText)
-            ' Mono reads the file's closing \par as one more empty line, which would grow at
-            ' every save and load. It is taken off again and the caret goes back to the start.
-            If RichTextBox1.Text.EndsWith(vbLf) Then
-                RichTextBox1.Select(RichTextBox1.TextLength - 1, 1)
-                RichTextBox1.SelectedText = ""
-                RichTextBox1.Select(0, 0)
-            End If
+            TrimLastLine()
         Catch ex As Exception
             ' When the load fails, the editor's current content is written to that path instead.
             ' From the list handler the editor was just cleared, so this leaves an empty entry
             ' file. An exception from this write is not caught.
             RichTextBox1.SaveFile(NowName, RichTextBoxStreamType.RichText)
         End Try
+    End Sub
+
+    'TrimLastLine()
+    ' Mono reads the closing \par of a file or of Rtf as one more empty line, which would grow at
+    ' every save and load. It is taken off again and the caret goes back to the start.
+    Sub TrimLastLine()
+        If RichTextBox1.Text.EndsWith(vbLf) Then
+            RichTextBox1.Select(RichTextBox1.TextLength - 1, 1)
+            RichTextBox1.SelectedText = ""
+            RichTextBox1.Select(0, 0)
+        End If
     End Sub
 
     'Start()
@@ -243,6 +251,9 @@ Public Class Form1
         ' Reset last, because both Clear and LoadFile raise TextChanged, which sets the flag.
         ' Resetting earlier would leave every freshly opened entry marked as changed.
         TextChange = False
+        ' Undo starts again from the page as it was loaded.
+        Undos.Clear()
+        PageRtf = RichTextBox1.Rtf
     End Sub
 
     'SaveDialog()
@@ -267,6 +278,14 @@ Public Class Form1
     'RichTextBox1 上の文字が変わった時のイベント　
     Private Sub RichTextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RichTextBox1.TextChanged
         TextChange = True
+        If Not Undoing Then Keep()
+    End Sub
+
+    'Keep()
+    '変更の前のページを、元に戻すために取っておく。文字の変更と、フォント・太字・赤字の後に呼ぶ
+    Sub Keep()
+        Undos.Push(PageRtf)
+        PageRtf = RichTextBox1.Rtf
     End Sub
 
     '------------ALL EVENT HAND----------------------'
@@ -316,8 +335,17 @@ Public Class Form1
     End Sub
 
     ''今の操作を戻すメッソド
+    ' Mono's own RichTextBox.Undo deletes one character too many and can throw, so the page
+    ' kept before the latest change is set back. With nothing kept, nothing happens.
     Sub undo()
-        RichTextBox1.Undo()
+        If Undos.Count > 0 Then
+            Undoing = True
+            PageRtf = Undos.Pop()
+            RichTextBox1.Rtf = PageRtf
+            TrimLastLine()
+            Undoing = False
+            TextChange = True
+        End If
     End Sub
 
     'コピーメッソド
@@ -449,6 +477,7 @@ Public Class Form1
         If FD.ShowDialog() = DialogResult.OK Then
             RichTextBox1.SelectionFont = FD.Font
             RichTextBox1.SelectionColor = FD.Color
+            Keep()
         End If
     End Sub
 
@@ -485,6 +514,7 @@ Public Class Form1
             End If
             'サイズは変更せず太字に変更
             RichTextBox1.SelectionFont = New Font(f.FontFamily, f.Size, fstyle)
+            Keep()
         End If
 
     End Sub
@@ -511,6 +541,7 @@ Public Class Form1
             RichTextBox1.SelectionColor = Color.Red
             ToolStripButton6.CheckState = System.Windows.Forms.CheckState.Checked
         End If
+        Keep()
     End Sub
 
     'ツールボックスの切り取りをクリック

@@ -1,15 +1,54 @@
 Public Class EditTest
 
     <Fact>
-    Public Sub UndoCutCopyPasteAndSelectAll()
+    Public Sub UndoTakesBackTheLatestChangeWithItsFormatting()
+        Using d As New Diary
+            d.Page("2025年01月", "01日", "one {\b two} three")
+            d.Page("2025年01月", "02日", "second")
+            d.Form1.Show()
+            d.Form1.ComboBox1.SelectedIndex = d.Form1.ComboBox1.FindString("2025年01月")
+            Dim box = d.Form1.RichTextBox1
+            Dim undo = d.Form1.元に戻すToolStripMenuItem
+
+            Clipboard.SetText("X ")
+            box.Select(4, 0)
+            d.Form1.貼り付けToolStripMenuItem.PerformClick()
+            undo.PerformClick()
+            Assert.Equal({"one two three"}, box.Lines)
+            box.Select(4, 3)
+            Assert.True(box.SelectionFont.Bold)
+
+            box.Select(7, 6)
+            d.Form1.切り取りToolStripMenuItem.PerformClick()
+            box.Select(0, 0)
+            d.Form1.貼り付けToolStripMenuItem.PerformClick()
+            undo.PerformClick()
+            undo.PerformClick()
+            Assert.Equal({"one two three"}, box.Lines)
+
+            box.Select(0, 3)
+            d.Form1.赤字にするToolStripMenuItem.PerformClick()
+            box.Select(box.TextLength, 0)
+            box.SelectedText = "!"
+            undo.PerformClick()
+            Assert.Equal({"one two three"}, box.Lines)
+            box.Select(0, 3)
+            Assert.Equal(Color.Red.ToArgb(), box.SelectionColor.ToArgb())
+
+            Using m As New Modal("No")
+                d.Form1.ListBox1.SelectedIndex = 1
+            End Using
+            undo.PerformClick()
+            Assert.Equal({"second"}, box.Lines)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CutCopyPasteAndSelectAll()
         Using d As New Diary
             d.Form1.Show()
             Dim box = d.Form1.RichTextBox1
             box.Text = "hello world"
-            box.Select(box.TextLength, 0)
-            box.SelectedText = "!"
-            d.Form1.元に戻すToolStripMenuItem.PerformClick()
-            Assert.Equal("hello world", box.Text)
 
             Clipboard.SetText("kept")
             box.Select(3, 0)
