@@ -184,10 +184,13 @@ Public Class Form1
             RichTextBox1.LoadFile(NowName, RichTextBoxStreamType.RichText)
             TrimLastLine()
         Catch ex As Exception
-            ' When the load fails, the editor's current content is written to that path instead.
-            ' From the list handler the editor was just cleared, so this leaves an empty entry
-            ' file. An exception from this write is not caught.
-            RichTextBox1.SaveFile(NowName, RichTextBoxStreamType.RichText)
+            ' Only an empty page is written from the editor's current content, which makes it rich
+            ' text. A page that cannot be read is left as it is, and the reason is shown.
+            If IO.File.Exists(NowName) AndAlso FileLen(NowName) = 0 Then
+                RichTextBox1.SaveFile(NowName, RichTextBoxStreamType.RichText)
+            Else
+                MessageBox.Show(ex.Message)
+            End If
         End Try
     End Sub
 

@@ -12,6 +12,16 @@ Public Class PageTest
             Assert.Equal({"02日", "10日"}, d.Form1.ListBox1.Items.Cast(Of String))
             Assert.Equal("02日", d.Form1.ListBox1.Text)
             Assert.Equal("first", d.Form1.RichTextBox1.Text)
+
+            ' 読めないページは書き換えず、そのわけを見せる
+            Dim locked = Path.Combine(d.Root, "Default", "2025年01月", "10日")
+            Using lock As New FileStream(locked, FileMode.Open, FileAccess.Read, FileShare.None)
+                Using m As New Modal("OK")
+                    d.Form1.ListBox1.SelectedIndex = 1
+                    Assert.Single(m.Said)
+                End Using
+            End Using
+            Assert.Equal("second", Diary.Read(locked).Text)
         End Using
     End Sub
 
