@@ -450,11 +450,10 @@ Public Class Form1
                 IO.Directory.CreateDirectory(FBD.SelectedPath & "\日記帳バックアップ" & "\" & DirName)
                 For Each FilePath As String In IO.Directory.GetFiles(Dir)
                     Dim FileName As String = IO.Path.GetFileName(FilePath)
-                    ' File.Copy without the overwrite flag throws when the target already exists,
-                    ' so backing up twice into the same folder stops at the first existing file.
-                    ' Only the folders directly under Rdir and the files directly inside them are
-                    ' copied.
-                    System.IO.File.Copy(FilePath, FBD.SelectedPath & "\日記帳バックアップ" & "\" & DirName & "\" & FileName)
+                    ' A page already in the backup is overwritten, so backing up again into the same
+                    ' folder brings it up to date. Only the folders directly under Rdir and the files
+                    ' directly inside them are copied.
+                    System.IO.File.Copy(FilePath, FBD.SelectedPath & "\日記帳バックアップ" & "\" & DirName & "\" & FileName, True)
                 Next
             Next
             MessageBox.Show("日記をバックアップしました", "バックアップ")

@@ -139,6 +139,12 @@ Public Class PageTest
                 d.Form1.日記をバックアップToolStripMenuItem.PerformClick()
                 Assert.Equal({"日記をバックアップしました"}, m.Said)
             End Using
+            ' 同じフォルダへのもう一度のバックアップは、新しいページで上書きする
+            d.Page("2025年01月", "01日", "changed")
+            Using m As New Modal("OK", "OK")
+                d.Form1.日記をバックアップToolStripMenuItem.PerformClick()
+                Assert.Equal({"日記をバックアップしました"}, m.Said)
+            End Using
             Dim pages = Directory.GetFiles(Path.Combine(d.Root, "Default"), "*", SearchOption.AllDirectories)
             Assert.Equal(2, pages.Length)
             For Each page In pages
