@@ -49,9 +49,10 @@ Public Class Form_Search
         End If
 
         ' Len of a Char is 2 (its size in bytes), so it is taken as a String, whose length is 1:
-        ' with the caret at 10, searching resumes at 11, past the current match.
+        ' with the caret at 10, searching resumes at 11, past the current match. With the caret at
+        ' the end of the text, it resumes at the end and finds nothing.
         Length = Len(CStr(FindStr))
-        CPoint = CPoint + Length
+        CPoint = Math.Min(CPoint + Length, Form1.RichTextBox1.Text.Length)
         Pointer = Form1.RichTextBox1.Text.IndexOf(FindStr, CPoint)
 
         If Pointer > -1 Then

@@ -108,6 +108,11 @@ Public Class EditTest
                 d.Form1.次を検索ToolStripMenuItem.PerformClick()
                 Assert.Equal({"bは見つかりません"}, m.Said)
             End Using
+            box.Select(box.TextLength, 0)
+            Using m As New Modal("OK")
+                d.Form1.次を検索ToolStripMenuItem.PerformClick()
+                Assert.Equal({"bは見つかりません"}, m.Said)
+            End Using
 
             box.Select(0, 0)
             d.Form1.検索ToolStripMenuItem.PerformClick()
