@@ -85,16 +85,16 @@ Public Class FileOperate
     End Sub
 
     Public Sub CreatDay()
+        ' Da already carries 日 from the Day setter, so length 2 means a single digit, and "5日"
+        ' becomes "05日". It is padded first, so the test below looks for the page's own name.
+        If Len(Da) = 2 Then
+            Da = "0" & Da
+        End If
+
         ' In VB an empty string equals Nothing, so empty parts also fail this test.
         If Yr <> Nothing And Not Mn = Nothing And Not Da = Nothing And Not System.IO.File.Exists(Rd & _
                             Yr & Mn & "\" & Da) Then
-            ' Da already carries 日 from the Day setter, so length 2 means a single digit, and "5日"
-            ' becomes "05日".
-            If Len(Da) = 2 Then
-                Da = "0" & Da
-            End If
-
-            ' This is checked again because the padding may have changed the name tested above.
+            ' Checked again just before the page is made.
             If (Not System.IO.File.Exists(Rd & _
                 Yr & Mn & "\" & Da)) Then
                 Try
