@@ -224,7 +224,8 @@ Partial Class Form1
         'フォント変更ToolStripMenuItem
         '
         Me.フォント変更ToolStripMenuItem.Name = "フォント変更ToolStripMenuItem"
-        Me.フォント変更ToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F), System.Windows.Forms.Keys)
+        Me.フォント変更ToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+            Or System.Windows.Forms.Keys.F), System.Windows.Forms.Keys)
         Me.フォント変更ToolStripMenuItem.Size = New System.Drawing.Size(194, 22)
         Me.フォント変更ToolStripMenuItem.Text = "フォント変更"
         '
