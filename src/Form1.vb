@@ -245,7 +245,8 @@ Public Class Form1
         ' This must run before NowName is reassigned below, so a Yes answer saves the text to the
         ' entry being left rather than to the one just picked.
         SaveDialog()
-        Fo.NowName = Fo.Rdir & ComboBox1.Text & "\" & ListBox1.Text
+        ' NowYM is the month whose days the list holds, also after a delete has emptied the month box.
+        Fo.NowName = Fo.Rdir & Fo.NowYM & "\" & ListBox1.Text
         TSL1.Text = Fo.NowName
         RichTextBox1.Clear()
         LoadFile(Fo.NowName)
@@ -266,12 +267,12 @@ Public Class Form1
             Dim Fsave As String = MessageBox.Show("日記を保存しますか？", "保存", MessageBoxButtons.YesNo)
             If Fsave = vbYes Then
                 SaveFile(Fo.NowName)
-                Fo.NowName = Fo.Rdir & ComboBox1.Text & "\" & ListBox1.Text
+                Fo.NowName = Fo.Rdir & Fo.NowYM & "\" & ListBox1.Text
                 TSL1.Text = Fo.NowName
                 LoadFile(Fo.NowName)
                 NowDayindex = ListBox1.SelectedIndex
             Else
-                Fo.NowName = Fo.Rdir & ComboBox1.Text & "\" & ListBox1.Text
+                Fo.NowName = Fo.Rdir & Fo.NowYM & "\" & ListBox1.Text
                 LoadFile(Fo.NowName)
             End If
         End If

@@ -112,6 +112,8 @@ Public Class PageTest
     <Fact>
     Public Sub DeletingAPageAsksFirst()
         Using d As New Diary
+            d.Page("2025年01月", "01日", "first")
+            d.Page("2025年01月", "02日", "second")
             d.Form1.Show()
             Using m As New Modal("No")
                 d.Form1.選択ページを削除ToolStripMenuItem.PerformClick()
@@ -124,6 +126,17 @@ Public Class PageTest
             End Using
             Assert.False(File.Exists(d.TodayPage))
             Assert.DoesNotContain(Diary.Today, d.Form1.ListBox1.Items.Cast(Of String))
+
+            ' 削除のあと、残った日を選ぶとそのページが開く
+            d.Form1.ComboBox1.SelectedIndex = d.Form1.ComboBox1.FindString("2025年01月")
+            Using m As New Modal("Yes")
+                d.Form1.ToolStripButton3.PerformClick()
+            End Using
+            Using m As New Modal("OK")
+                d.Form1.ListBox1.SelectedIndex = 0
+                Assert.Empty(m.Said)
+            End Using
+            Assert.Equal("second", d.Form1.RichTextBox1.Text)
         End Using
     End Sub
 
