@@ -3,9 +3,9 @@ Public Class FileOperate
     ''' <summary>
     ''' Until the setters run, these defaults lack the 年/月/日 suffixes and the zero padding.
     ''' </summary>
-    Private Yr As String = DateTime.Now.Year().ToString()
-    Private Mn As String = DateTime.Now.Month().ToString()
-    Private Da As String = DateTime.Now.Day().ToString()
+    Private Yr As String = DateTime.Now.Year.ToString()
+    Private Mn As String = DateTime.Now.Month.ToString()
+    Private Da As String = DateTime.Now.Day.ToString()
     Private NYM As String
     Private NowNa As String
 
@@ -51,9 +51,8 @@ Public Class FileOperate
     Public Property Month As String
         Set(ByVal value As String)
             If Len(value) = 1 Then
-                ' A one-character month gets a leading zero, so "3" becomes "03月". The integer 0
-                ' is concatenated as text.
-                Mn = 0 & value & "月"
+                ' A one-character month gets a leading zero, so "3" becomes "03月".
+                Mn = "0" & value & "月"
             Else
                 Mn = value & "月"
             End If
