@@ -264,8 +264,8 @@ Public Class Form1
     '保存するかしないかの確認（ダイアログボックスを表示し確認)する
     Sub SaveDialog()
         If TextChange = True Then
-            Dim Fsave As String = MessageBox.Show("日記を保存しますか？", "保存", MessageBoxButtons.YesNo)
-            If Fsave = vbYes Then
+            Dim Fsave As DialogResult = MessageBox.Show("日記を保存しますか？", "保存", MessageBoxButtons.YesNo)
+            If Fsave = DialogResult.Yes Then
                 SaveFile(Fo.NowName)
                 Fo.NowName = Fo.Rdir & Fo.NowYM & "\" & ListBox1.Text
                 TSL1.Text = Fo.NowName
