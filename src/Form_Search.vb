@@ -17,7 +17,6 @@ Public Class Form_Search
             Exit Sub
         End If
 
-        FindStr = ""
         ' Converting to Char keeps only the first character, so only that character is searched.
         FindStr = CType(TextBox1.Text, Char)
         Pointer = Form1.RichTextBox1.Text.IndexOf(FindStr, CPoint)
