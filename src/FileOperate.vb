@@ -93,19 +93,15 @@ Public Class FileOperate
         ' In VB an empty string equals Nothing, so empty parts also fail this test.
         If Yr <> Nothing And Not Mn = Nothing And Not Da = Nothing And Not System.IO.File.Exists(Rd & _
                             Yr & Mn & "\" & Da) Then
-            ' Checked again just before the page is made.
-            If (Not System.IO.File.Exists(Rd & _
-                Yr & Mn & "\" & Da)) Then
-                Try
-                    Fstream = System.IO.File.Create(Rd & _
-                            Yr & Mn & "\" & Da)
-                    ' File.Create returns an open stream. Closing it at once keeps the new empty
-                    ' page from staying locked.
-                    Fstream.Close()
-                Catch ex As Exception
-                    MessageBox.Show(ex.Message)
-                End Try
-            End If
+            Try
+                Fstream = System.IO.File.Create(Rd & _
+                        Yr & Mn & "\" & Da)
+                ' File.Create returns an open stream. Closing it at once keeps the new empty
+                ' page from staying locked.
+                Fstream.Close()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
 
 
         Else
